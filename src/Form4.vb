@@ -9,9 +9,6 @@ Public Class Form4
         If dl = 1 Then
             e.Cancel = True
             MsgBox("Merci d'attendre la fin de la désinstallation", vbCritical)
-        Else
-
         End If
-
     End Sub
 End Class
